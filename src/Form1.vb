@@ -47,6 +47,8 @@ Public Class Form1
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "error",
                                 MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                ' Without this, an address from an earlier load would load the file again.
+                Staddr = 0
             End Try
 
             ' A start address of 0 loads nothing.
