@@ -34,21 +34,14 @@ Public Class Form1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
-        ' Clearing first keeps lines from an earlier, longer file off the pages of this one.
-        k = 1
-        Do
-            Hexline(k) = ""
-            k = k + 1
-        Loop While (k <= 3000)
-
         If TextBox2.Text <> "" Then
             Try
                 Staddr = Convert.ToInt32(TextBox2.Text, 16)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "error",
                                 MessageBoxButtons.OK, MessageBoxIcon.Stop)
-                ' Without this, an address from an earlier load would load the file again.
-                Staddr = 0
+                ' The listing and the address of an earlier load stay.
+                Exit Sub
             End Try
 
             ' A start address of 0 loads nothing.
@@ -58,6 +51,9 @@ Public Class Form1
                     If ofd.ShowDialog() = DialogResult.OK Then
                         ''OKボタンがクリックされたとき、選択されたファイル名を表示する
                         Console.WriteLine(ofd.FileName)
+                    Else
+                        ' Cancel keeps the listing that is loaded.
+                        Exit Sub
                     End If
 
                     '読み込む
@@ -67,6 +63,13 @@ Public Class Form1
 
                     '読み込む
                     Dim Hexbuf As String = String.Empty
+
+                    ' Clearing first keeps lines from an earlier, longer file off the pages of this one.
+                    k = 1
+                    Do
+                        Hexline(k) = ""
+                        k = k + 1
+                    Loop While (k <= 3000)
 
                     ''ファイルの内容をすべて読み込む
                     Linecount = 1

@@ -13,8 +13,9 @@ Public Class Form1Tests
     End Sub
 
     ' Clicks a button as a user does. A timer answers each dialog or box that it opens with that
-    ' form's accept button, and the captions of the forms answered are returned.
-    Private Shared Function Click(form As Form1, button As Button) As List(Of String)
+    ' form's accept button, or its cancel button when asked, and the captions of the forms answered
+    ' are returned.
+    Private Shared Function Click(form As Form1, button As Button, Optional cancel As Boolean = False) As List(Of String)
         Dim answered As New List(Of String)
         Using timer As New Timer With {.Interval = 200}
             AddHandler timer.Tick,
@@ -23,7 +24,7 @@ Public Class Form1Tests
                         Dim other As Form = Application.OpenForms(n)
                         If other IsNot form AndAlso other.AcceptButton IsNot Nothing Then
                             answered.Add(other.Text)
-                            other.AcceptButton.PerformClick()
+                            Call If(cancel, other.CancelButton, other.AcceptButton).PerformClick()
                         End If
                     Next
                 End Sub
@@ -57,8 +58,8 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub StartAddressThatIsEmptyZeroOrNotHexLoadsNothing()
-        Using form = Load("8000", Listing("FFFF"))
+    Public Sub StartAddressThatIsEmptyZeroOrNotHexOrCancelLoadsNothingAndKeepsTheListing()
+        Using form = Load("8000", Listing("FFFF", "0102"))
             ChooseFile(form, "ofd", Listing("0102"))
             form.TextBox2.Text = "XYZ"
             Assert.Equal({"error"}, Click(form, form.Button3))
@@ -67,6 +68,10 @@ Public Class Form1Tests
                 Assert.Empty(Click(form, form.Button3))
             Next
             Assert.Equal({"8000", "FFFF"}, {form.TextBox11.Text, form.TextBox31.Text})
+            form.TextBox2.Text = "8000"
+            form.TextBox31.Text = "FFFE"
+            Assert.Equal({"Open"}, Click(form, form.Button3, cancel:=True))
+            Assert.Equal({"FFFE", "0102", "FD"}, {form.TextBox31.Text, form.TextBox32.Text, form.TextBox51.Text})
         End Using
     End Sub
 
