@@ -203,9 +203,12 @@ Public Class Form1
             ' example, 3 characters gives 1.5, which rounds to 2. An empty line adds nothing.
             For i = 1 To CInt(linelen / 2)
                 Moji = Strings.Mid(Hexline(Topcount + rec), (i - 1) * 2 + 1, 2)
-                ' Characters that are not hex make Convert.ToInt32 throw. No handler on this path
-                ' catches it.
-                suji = Convert.ToInt32(Moji, 16)
+                ' A pair that is not hex, such as "G1", adds nothing.
+                Try
+                    suji = Convert.ToInt32(Moji, 16)
+                Catch ex As Exception
+                    suji = 0
+                End Try
                 Hsum = Hsum + suji
                 Vsum(i) = Vsum(i) + suji
             Next

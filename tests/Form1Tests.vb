@@ -96,6 +96,8 @@ Public Class Form1Tests
             Assert.Equal({"03", "02"}, {form.TextBox51.Text, form.TextBox52.Text})
             Assert.Equal("0401" & New String("0"c, 28), form.TextBox49.Text)
             Assert.Equal("05", form.TextBox69.Text)
+            form.TextBox32.Text = "G1FF"
+            Assert.Equal({"FF", "02"}, {form.TextBox52.Text, form.TextBox69.Text})
         End Using
     End Sub
 
