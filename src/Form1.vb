@@ -17,10 +17,10 @@ Public Class Form1
     Dim Vsum(16) As Integer
     Dim HVsum As Integer
     ''' <summary>
-    ''' Lines are 1-based, and element 0 is unused. PageDisp reads up to Dispcount + 15, so the last
-    ''' page must stay within 3000.
+    ''' Lines are 1-based, and element 0 is unused. A listing holds up to 3000 lines. PageDisp reads
+    ''' up to Dispcount + 15, so 15 more elements hold the rows past the end of the last page.
     ''' </summary>
-    Dim Hexline(3000) As String
+    Dim Hexline(3015) As String
     Dim Staddr As Integer
     Dim Linecount As Integer
     ''' <summary>
@@ -57,31 +57,33 @@ Public Class Form1
                     End If
 
                     '読み込む
-                    Dim fs As New System.IO.StreamReader(
+                    Using fs As New System.IO.StreamReader(
                 ofd.FileName,
                 System.Text.Encoding.Default)
 
-                    '読み込む
-                    Dim Hexbuf As String = String.Empty
+                        '読み込む
+                        Dim Hexbuf As String = String.Empty
 
-                    ' Clearing first keeps lines from an earlier, longer file off the pages of this one.
-                    k = 1
-                    Do
-                        Hexline(k) = ""
-                        k = k + 1
-                    Loop While (k <= 3000)
+                        ' Clearing first keeps lines from an earlier, longer file off the pages of
+                        ' this one.
+                        k = 1
+                        Do
+                            Hexline(k) = ""
+                            k = k + 1
+                        Loop While (k <= 3015)
 
-                    ''ファイルの内容をすべて読み込む
-                    Linecount = 1
-                    While fs.Peek() >= 0
-                        ' More than 3000 lines overruns Hexline. The Catch below then reports it.
-                        Hexline(Linecount) = fs.ReadLine()
-                        ' Linecount ends one past the last line read. For example, 40 lines leaves
-                        ' 41.
-                        Linecount = Linecount + 1
-                    End While
+                        ''ファイルの内容をすべて読み込む
+                        Linecount = 1
+                        While fs.Peek() >= 0
+                            ' More than 3000 lines is an error, which the Catch below reports.
+                            If Linecount > 3000 Then Throw New IndexOutOfRangeException()
+                            Hexline(Linecount) = fs.ReadLine()
+                            ' Linecount ends one past the last line read. For example, 40 lines leaves
+                            ' 41.
+                            Linecount = Linecount + 1
+                        End While
 
-                    fs.Close()
+                    End Using
 
                     Dispcount = 1
                     PageDisp(Dispcount)

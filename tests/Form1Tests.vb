@@ -87,6 +87,13 @@ Public Class Form1Tests
             form.Button70.PerformClick()
             Assert.Equal({"0100", "01", "88"}, {form.TextBox11.Text, form.TextBox31.Text, form.TextBox69.Text})
         End Using
+        ' 3000 lines, the most a listing holds, end on a page from line 2993 to 3008.
+        Using form = Load("100", Listing(Enumerable.Repeat("01", 3000).ToArray()))
+            For n = 1 To 188
+                form.Button71.PerformClick()
+            Next
+            Assert.Equal({"BC00", "01", ""}, {form.TextBox11.Text, form.TextBox38.Text, form.TextBox39.Text})
+        End Using
     End Sub
 
     <Fact>
