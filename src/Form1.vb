@@ -61,9 +61,6 @@ Public Class Form1
                 ofd.FileName,
                 System.Text.Encoding.Default)
 
-                        '読み込む
-                        Dim Hexbuf As String = String.Empty
-
                         ' Clearing first keeps lines from an earlier, longer file off the pages of
                         ' this one.
                         k = 1
