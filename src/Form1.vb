@@ -370,7 +370,7 @@ Public Class Form1
         ' Only the loaded line count is written, each line ending in CR LF. Text typed into blank
         ' rows past the end is not saved.
         For k = 1 To (Linecount - 1)
-            TextBox80.Text = TextBox80.Text & Hexline(k) & Chr(13) & Chr(10)
+            TextBox80.Text = TextBox80.Text & Hexline(k) & vbCrLf
         Next
 
         'フィルタ設定
